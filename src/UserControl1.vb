@@ -18,13 +18,14 @@ Public Class UserControl1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The parts are held as strings and compared through Val, so each test is numeric.
         Dim myHour, myMinute, mySeconds, myDayOfWeek, myDateOfMonth, myMonth, myYear, strTime As String
-        myHour = Date.Now.Hour
-        myMinute = Date.Now.Minute
-        mySeconds = Date.Now.Second
-        myDayOfWeek = Date.Now.DayOfWeek
-        myDateOfMonth = Date.Now.Day
-        myMonth = Date.Now.Month
-        myYear = Date.Now.Year
+        Dim myNow As Date = Date.Now
+        myHour = myNow.Hour
+        myMinute = myNow.Minute
+        mySeconds = myNow.Second
+        myDayOfWeek = myNow.DayOfWeek
+        myDateOfMonth = myNow.Day
+        myMonth = myNow.Month
+        myYear = myNow.Year
         ' Minutes and seconds are padded to two digits and hours are not, so 9 h 5 min 7 s gives
         ' 9:05:07.
         If Val(myMinute) >= 0 And Val(myMinute) <= 9 Then

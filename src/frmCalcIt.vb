@@ -12,7 +12,7 @@ Public Class frmCalcIt
 
     ''' <summary>
     ''' Each entry is saved here before a character is added, so Back can restore it. back(0) holds
-    ''' "0" and numBack points at the next free slot, starting at 1.
+    ''' "0" and numBack points at the next free slot, starting at 1 with each fresh entry.
     ''' </summary>
     Dim back(50) As String
     Dim numBack As Integer
@@ -28,9 +28,10 @@ Public Class frmCalcIt
     Dim y, b As Boolean
     ''' <summary>
     ''' o is the pending operator: 0 multiply, 1 divide, 2 add, 3 subtract, 4 power, 5 after an
-    ''' instant function. o5 keeps the operator pending before that, and 5 there means none.
+    ''' instant function. o5 keeps the operator pending before that, and 5 there means none. Load
+    ''' and Clear set o to 2, so that with no left operand (num2 empty, read as 0) = shows the entry.
     ''' </summary>
-    Dim o, o5 As Integer        ' o5 is for equal function
+    Dim o, o5 As Integer        ' o5 is for equal function and the operators after an instant function
 
     ''' <summary>
     ''' End stops the program at once, without raising the form's closing events.
@@ -40,13 +41,14 @@ Public Class frmCalcIt
     End Sub
 
     ''' <summary>
-    ''' All digit handlers follow this pattern: start a fresh entry when b is False, otherwise save
-    ''' the current text for Back and append.
+    ''' All digit handlers follow this pattern: start a fresh entry, and Back's history with it, when
+    ''' b is False, otherwise save the current text for Back and append.
     ''' </summary>
     Private Sub bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt1.Click
         If b = False Then
             txtEnter.Text = "1"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -58,6 +60,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "2"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -69,6 +72,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "3"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -80,6 +84,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "4"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -91,6 +96,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "5"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -103,6 +109,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "6"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -115,6 +122,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "7"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -127,6 +135,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "8"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -139,6 +148,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "9"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -151,6 +161,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "0"
             b = True
+            numBack = 1
         Else
             back(numBack) = txtEnter.Text
             numBack = numBack + 1
@@ -169,6 +180,7 @@ Public Class frmCalcIt
         y = False
         b = False
         numBack = 1
+        o = 2
     End Sub
 
     ''' <summary>
@@ -192,6 +204,7 @@ Public Class frmCalcIt
         If b = False Then
             txtEnter.Text = "0."
             b = True
+            numBack = 1
         Else
             For i As Integer = 0 To n
                 l = s.Substring(i, 1)
@@ -221,12 +234,15 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub frmCalcIt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Val reads only a point as the decimal separator, so numbers are written with one too.
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.InvariantCulture
         back(0) = "0"
         numBack = 1
         num1 = ""
         num2 = ""
         y = False
         b = False
+        o = 2
         o5 = 5
     End Sub
 
@@ -247,9 +263,10 @@ Public Class frmCalcIt
             b = False
         ElseIf y = True Then
             ' The operator already pending in o is applied here, not this one, which becomes
-            ' pending afterwards. Case 5, after an instant function, applies this button's own
-            ' operator.
+            ' pending afterwards. After an instant function o is 5, and the operator pending
+            ' before it, kept in o5, is applied.
             num1 = txtEnter.Text
+            If o = 5 Then o = o5
             Select Case o
                 Case 0
                     num2 = Val(num1) * Val(num2)
@@ -287,6 +304,7 @@ Public Class frmCalcIt
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
+            If o = 5 Then o = o5
             Select Case o
                 Case 0
                     num2 = Val(num1) * Val(num2)
@@ -321,6 +339,7 @@ Public Class frmCalcIt
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
+            If o = 5 Then o = o5
             Select Case o
                 Case 0
                     num2 = Val(num1) * Val(num2)
@@ -356,6 +375,7 @@ Public Class frmCalcIt
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
+            If o = 5 Then o = o5
             Select Case o
                 Case 0
                     num2 = Val(num1) * Val(num2)
@@ -391,6 +411,7 @@ Public Class frmCalcIt
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
+            If o = 5 Then o = o5
             Select Case o
                 Case 0
                     num2 = Val(num1) * Val(num2)
@@ -418,15 +439,15 @@ Public Class frmCalcIt
     End Sub
 
     ''' <summary>
-    ''' Setting o to 5 while o5 keeps the pending operator lets Equal still apply it: 9 + 16 Sqrt =
-    ''' shows 4, then 4 + 9 = 13.
+    ''' Setting o to 5 while o5 keeps the pending operator lets Equal or the next operator still
+    ''' apply it: 9 + 16 Sqrt = shows 4, then 4 + 9 = 13. A second instant function keeps o5.
     ''' </summary>
     Private Sub btSqrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSqrt.Click
         ' sqrt instantaneous
         txtEnter.Text = Math.Sqrt(Val(txtEnter.Text))
         txtRecord.Text += "Sqrt  (" & txtEnter.Text & ")" & vbCrLf
         b = False
-        o5 = o
+        If o <> 5 Then o5 = o
         o = 5
     End Sub
 
@@ -445,7 +466,7 @@ Public Class frmCalcIt
         txtEnter.Text = num1
 
         b = False
-        o5 = o
+        If o <> 5 Then o5 = o
         o = 5
     End Sub
 
@@ -456,13 +477,14 @@ Public Class frmCalcIt
         txtRecord.Text += "1/" & txtEnter.Text & "  (" & num1 & ")" & vbCrLf
         txtEnter.Text = num1
         b = False
-        o5 = o
+        If o <> 5 Then o5 = o
         o = 5
     End Sub
 
     Private Sub btEqual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btEqual.Click
         num1 = txtEnter.Text
-        ' When o is 5 the operator saved in o5 is used. If o5 is also 5, num2 keeps its value.
+        ' When o is 5 the operator saved in o5 is used. If o5 is also 5, none was pending and the
+        ' entry becomes the result.
         Select Case o
             Case 0
                 num2 = Val(num1) * Val(num2)
@@ -486,6 +508,8 @@ Public Class frmCalcIt
                         num2 = Val(num2) - Val(num1)
                     Case 4
                         num2 = Math.Pow(Val(num2), Val(num1))
+                    Case 5
+                        num2 = num1
                 End Select
         End Select
         txtRecord.Text += num1 & vbCrLf & "=" & vbCrLf & num2 & vbCrLf & vbCrLf
@@ -509,5 +533,6 @@ Public Class frmCalcIt
         y = False
         b = False
         numBack = 1
+        o = 2
     End Sub
 End Class

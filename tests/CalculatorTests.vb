@@ -40,6 +40,13 @@ Public Class CalculatorTests
         Assert.Equal("1", Display)
         Press(calc, "Back")
         Assert.Equal("0", Display)
+        Press(calc, "Clear", "1", "2", "+", "3", "Back")
+        Assert.Equal("0", Display)
+        For i As Integer = 1 To 6
+            Press(calc, "1", "2", "3", "4", "5", "6", "7", "8", "9", "0", "+")
+        Next
+        Press(calc, "1", "2")
+        Assert.Equal("12", Display)
     End Sub
 
     <Fact>
@@ -81,6 +88,31 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
+    Public Sub EqualsWithNoOperatorPendingShowsTheEntry()
+        Press(calc, "2", "5", "Sqrt", "=")
+        Assert.Equal("5", Display)
+        Press(calc, "6", "*", "3", "=", "Clear", "7", "=")
+        Assert.Equal("7", Display)
+        Press(calc, "1", "4", "+", "4", "Sqrt", "=", "Sqrt", "=")
+        Assert.Equal("4", Display)
+    End Sub
+
+    <Fact>
+    Public Sub FractionsKeepTheirPointUnderACommaLocale()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using comma As New eldeTia.frmCalcIt
+                comma.Show()
+                Press(comma, "1", "/", "4", "*", "2", "=")
+                Assert.Equal("0.5", Named(comma, "txtEnter").Text)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub InstantFunctionsKeepThePendingOperator()
         Press(calc, "9", "+", "1", "6", "Sqrt")
         Assert.Equal("4", Display)
@@ -92,6 +124,8 @@ Public Class CalculatorTests
         Assert.Equal("220", Display)
         Press(calc, "4", "1/x")
         Assert.Equal("0.25", Display)
+        Press(calc, "Clear", "9", "+", "1", "6", "Sqrt", "Sqrt", "*", "2", "=")
+        Assert.Equal("22", Display)
         Assert.Contains("Sqrt  (4)" & vbCrLf, Tape)
         Assert.Contains("10%  (20)" & vbCrLf, Tape)
         Assert.Contains("1/4  (0.25)" & vbCrLf, Tape)
