@@ -27,11 +27,11 @@ Public Class frmCalcIt
     ''' </summary>
     Dim y, b As Boolean
     ''' <summary>
-    ''' o is the pending operator: 0 multiply, 1 divide, 2 add, 3 subtract, 4 power, 5 after an
-    ''' instant function. o5 keeps the operator pending before that, and 5 there means none. Load
-    ''' and Clear set o to 2, so that with no left operand (num2 empty, read as 0) = shows the entry.
+    ''' op is the pending operator: 0 multiply, 1 divide, 2 add, 3 subtract, 4 power, 5 after an
+    ''' instant function. lastOp keeps the operator pending before that, and 5 there means none. Load
+    ''' and Clear set op to 2, so that with no left operand (num2 empty, read as 0) = shows the entry.
     ''' </summary>
-    Dim o, o5 As Integer        ' o5 is for equal function and the operators after an instant function
+    Dim op, lastOp As Integer        ' lastOp is for equal function and the operators after an instant function
 
     ''' <summary>
     ''' End stops the program at once, without raising the form's closing events.
@@ -180,7 +180,7 @@ Public Class frmCalcIt
         y = False
         b = False
         numBack = 1
-        o = 2
+        op = 2
     End Sub
 
     ''' <summary>
@@ -242,8 +242,8 @@ Public Class frmCalcIt
         num2 = ""
         y = False
         b = False
-        o = 2
-        o5 = 5
+        op = 2
+        lastOp = 5
     End Sub
 
     Private Sub btClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btClearAll.Click
@@ -258,16 +258,16 @@ Public Class frmCalcIt
         If y = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "*" & vbCrLf
-            o = 0
+            op = 0
             y = True
             b = False
         ElseIf y = True Then
-            ' The operator already pending in o is applied here, not this one, which becomes
-            ' pending afterwards. After an instant function o is 5, and the operator pending
-            ' before it, kept in o5, is applied.
+            ' The operator already pending in op is applied here, not this one, which becomes
+            ' pending afterwards. After an instant function op is 5, and the operator pending
+            ' before it, kept in lastOp, is applied.
             num1 = txtEnter.Text
-            If o = 5 Then o = o5
-            Select Case o
+            If op = 5 Then op = lastOp
+            Select Case op
                 Case 0
                     num2 = Val(num1) * Val(num2)
                 Case 1
@@ -283,12 +283,12 @@ Public Class frmCalcIt
                 Case 5
                     num2 = Val(num1) * Val(num2)
             End Select
-            o5 = o
+            lastOp = op
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "*" & vbCrLf
 
             ' reset must be at the end
             b = False
-            o = 0
+            op = 0
             y = True
             txtEnter.Text = num2
         End If
@@ -299,13 +299,13 @@ Public Class frmCalcIt
         If y = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "/" & vbCrLf
-            o = 1
+            op = 1
             y = True
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
-            If o = 5 Then o = o5
-            Select Case o
+            If op = 5 Then op = lastOp
+            Select Case op
                 Case 0
                     num2 = Val(num1) * Val(num2)
                 Case 1
@@ -319,12 +319,12 @@ Public Class frmCalcIt
                 Case 5
                     num2 = Val(num2) / Val(num1)
             End Select
-            o5 = o
+            lastOp = op
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "/" & vbCrLf
 
             ' reset must be at the end
             b = False
-            o = 1
+            op = 1
             y = True
             txtEnter.Text = num2
         End If
@@ -334,13 +334,13 @@ Public Class frmCalcIt
         If y = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "+" & vbCrLf
-            o = 2
+            op = 2
             y = True
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
-            If o = 5 Then o = o5
-            Select Case o
+            If op = 5 Then op = lastOp
+            Select Case op
                 Case 0
                     num2 = Val(num1) * Val(num2)
                 Case 1
@@ -354,12 +354,12 @@ Public Class frmCalcIt
                 Case 5
                     num2 = Val(num1) + Val(num2)
             End Select
-            o5 = o
+            lastOp = op
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "+" & vbCrLf
 
             ' reset must be at the end
             b = False
-            o = 2
+            op = 2
             y = True
             txtEnter.Text = num2
         End If
@@ -370,13 +370,13 @@ Public Class frmCalcIt
         If y = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "-" & vbCrLf
-            o = 3
+            op = 3
             y = True
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
-            If o = 5 Then o = o5
-            Select Case o
+            If op = 5 Then op = lastOp
+            Select Case op
                 Case 0
                     num2 = Val(num1) * Val(num2)
                 Case 1
@@ -390,12 +390,12 @@ Public Class frmCalcIt
                 Case 5
                     num2 = Val(num2) - Val(num1)
             End Select
-            o5 = o
+            lastOp = op
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "-" & vbCrLf
 
             ' reset must be at the end
             b = False
-            o = 3
+            op = 3
             y = True
             txtEnter.Text = num2
         End If
@@ -406,13 +406,13 @@ Public Class frmCalcIt
         If y = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "^" & vbCrLf
-            o = 4
+            op = 4
             y = True
             b = False
         ElseIf y = True Then
             num1 = txtEnter.Text
-            If o = 5 Then o = o5
-            Select Case o
+            If op = 5 Then op = lastOp
+            Select Case op
                 Case 0
                     num2 = Val(num1) * Val(num2)
                 Case 1
@@ -426,12 +426,12 @@ Public Class frmCalcIt
                 Case 5
                     num2 = Math.Pow(Val(num2), Val(num1))
             End Select
-            o5 = o
+            lastOp = op
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "^" & vbCrLf
 
             ' reset must be at the end
             b = False
-            o = 4
+            op = 4
             y = True
             txtEnter.Text = num2
         End If
@@ -439,16 +439,16 @@ Public Class frmCalcIt
     End Sub
 
     ''' <summary>
-    ''' Setting o to 5 while o5 keeps the pending operator lets Equal or the next operator still
-    ''' apply it: 9 + 16 Sqrt = shows 4, then 4 + 9 = 13. A second instant function keeps o5.
+    ''' Setting op to 5 while lastOp keeps the pending operator lets Equal or the next operator still
+    ''' apply it: 9 + 16 Sqrt = shows 4, then 4 + 9 = 13. A second instant function keeps lastOp.
     ''' </summary>
     Private Sub btSqrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSqrt.Click
         ' sqrt instantaneous
         txtEnter.Text = Math.Sqrt(Val(txtEnter.Text))
         txtRecord.Text += "Sqrt  (" & txtEnter.Text & ")" & vbCrLf
         b = False
-        If o <> 5 Then o5 = o
-        o = 5
+        If op <> 5 Then lastOp = op
+        op = 5
     End Sub
 
     Private Sub pcbShowAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pcbShowAbout.Click
@@ -466,8 +466,8 @@ Public Class frmCalcIt
         txtEnter.Text = num1
 
         b = False
-        If o <> 5 Then o5 = o
-        o = 5
+        If op <> 5 Then lastOp = op
+        op = 5
     End Sub
 
     Private Sub btResp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btResp.Click
@@ -477,15 +477,15 @@ Public Class frmCalcIt
         txtRecord.Text += "1/" & txtEnter.Text & "  (" & num1 & ")" & vbCrLf
         txtEnter.Text = num1
         b = False
-        If o <> 5 Then o5 = o
-        o = 5
+        If op <> 5 Then lastOp = op
+        op = 5
     End Sub
 
     Private Sub btEqual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btEqual.Click
         num1 = txtEnter.Text
-        ' When o is 5 the operator saved in o5 is used. If o5 is also 5, none was pending and the
+        ' When op is 5 the operator saved in lastOp is used. If lastOp is also 5, none was pending and the
         ' entry becomes the result.
-        Select Case o
+        Select Case op
             Case 0
                 num2 = Val(num1) * Val(num2)
             Case 1
@@ -497,7 +497,7 @@ Public Class frmCalcIt
             Case 4
                 num2 = Math.Pow(Val(num2), Val(num1))
             Case 5
-                Select Case o5
+                Select Case lastOp
                     Case 0
                         num2 = Val(num1) * Val(num2)
                     Case 1
@@ -515,9 +515,9 @@ Public Class frmCalcIt
         txtRecord.Text += num1 & vbCrLf & "=" & vbCrLf & num2 & vbCrLf & vbCrLf
 
         b = False
-        ' Because o is kept, pressing = again repeats the last operation on the result: 2 + 3 = =
+        ' Because op is kept, pressing = again repeats the last operation on the result: 2 + 3 = =
         ' shows 5, then 10.
-        o5 = 5
+        lastOp = 5
         y = False   ' this enables to work with results
         txtEnter.Text = num2
     End Sub
@@ -533,6 +533,6 @@ Public Class frmCalcIt
         y = False
         b = False
         numBack = 1
-        o = 2
+        op = 2
     End Sub
 End Class
