@@ -195,20 +195,16 @@ Public Class frmCalcIt
     ''' entry shows "0." and saves nothing for Back.
     ''' </summary>
     Private Sub btDot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDot.Click
-        Dim s, l As String
-        Dim n As Integer
+        Dim s As String
         s = txtEnter.Text
-        n = s.Length
-        n -= 1
         Dim dot As Boolean = False
         If b = False Then
             txtEnter.Text = "0."
             b = True
             numBack = 1
         Else
-            For i As Integer = 0 To n
-                l = s.Substring(i, 1)
-                If l = "." Then
+            For i As Integer = 0 To s.Length - 1
+                If s.Substring(i, 1) = "." Then
                     dot = True
                 End If
             Next i
