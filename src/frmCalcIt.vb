@@ -22,14 +22,15 @@ Public Class frmCalcIt
     ''' </summary>
     Dim num1, num2 As String
     ''' <summary>
-    ''' y is True once a left operand is stored and an operator is pending. b is True while a number
-    ''' is being typed, so False makes the next digit replace the display.
+    ''' pending is True once a left operand is stored and an operator is pending. typing is True
+    ''' while a number is being typed, so False makes the next digit replace the display.
     ''' </summary>
-    Dim y, b As Boolean
+    Dim pending, typing As Boolean
     ''' <summary>
     ''' op is the pending operator: 0 multiply, 1 divide, 2 add, 3 subtract, 4 power, 5 after an
-    ''' instant function. lastOp keeps the operator pending before that, and 5 there means none. Load
-    ''' and Clear set op to 2, so that with no left operand (num2 empty, read as 0) = shows the entry.
+    ''' instant function. lastOp keeps the operator pending before that, and 5 there means none.
+    ''' Load and Clear set op to 2, so that with no left operand (num2 empty, read as 0) = shows the
+    ''' entry.
     ''' </summary>
     Dim op, lastOp As Integer        ' lastOp is for equal function and the operators after an instant function
 
@@ -42,12 +43,12 @@ Public Class frmCalcIt
 
     ''' <summary>
     ''' All digit handlers follow this pattern: start a fresh entry, and Back's history with it, when
-    ''' b is False, otherwise save the current text for Back and append.
+    ''' typing is False, otherwise save the current text for Back and append.
     ''' </summary>
     Private Sub bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt1.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "1"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -57,9 +58,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt2.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "2"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -69,9 +70,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt3.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "3"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -81,9 +82,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt4.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "4"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -93,9 +94,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt5.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "5"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -106,9 +107,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt6.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "6"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -119,9 +120,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt7.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "7"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -132,9 +133,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt8.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "8"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -145,9 +146,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt9.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "9"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -158,9 +159,9 @@ Public Class frmCalcIt
     End Sub
 
     Private Sub bt0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt0.Click
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "0"
-            b = True
+            typing = True
             numBack = 1
         Else
             back(numBack) = txtEnter.Text
@@ -177,14 +178,14 @@ Public Class frmCalcIt
         txtEnter.Text = "0"
         num1 = ""
         num2 = ""
-        y = False
-        b = False
+        pending = False
+        typing = False
         numBack = 1
         op = 2
     End Sub
 
     ''' <summary>
-    ''' b is left unchanged, so digits typed next are appended to the negated text.
+    ''' typing is left unchanged, so digits typed next are appended to the negated text.
     ''' </summary>
     Private Sub btNeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btNeg.Click
         txtEnter.Text = Val(txtEnter.Text) * -1
@@ -198,9 +199,9 @@ Public Class frmCalcIt
         Dim s As String
         s = txtEnter.Text
         Dim dot As Boolean = False
-        If b = False Then
+        If typing = False Then
             txtEnter.Text = "0."
-            b = True
+            typing = True
             numBack = 1
         Else
             For i As Integer = 0 To s.Length - 1
@@ -236,8 +237,8 @@ Public Class frmCalcIt
         numBack = 1
         num1 = ""
         num2 = ""
-        y = False
-        b = False
+        pending = False
+        typing = False
         op = 2
         lastOp = 5
     End Sub
@@ -251,13 +252,13 @@ Public Class frmCalcIt
     ''' 20 at =.
     ''' </summary>
     Private Sub btMult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btMult.Click
-        If y = False Then
+        If pending = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "*" & vbCrLf
             op = 0
-            y = True
-            b = False
-        ElseIf y = True Then
+            pending = True
+            typing = False
+        ElseIf pending = True Then
             ' The operator already pending in op is applied here, not this one, which becomes
             ' pending afterwards. After an instant function op is 5, and the operator pending
             ' before it, kept in lastOp, is applied.
@@ -283,22 +284,22 @@ Public Class frmCalcIt
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "*" & vbCrLf
 
             ' reset must be at the end
-            b = False
+            typing = False
             op = 0
-            y = True
+            pending = True
             txtEnter.Text = num2
         End If
 
     End Sub
 
     Private Sub btDiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDiv.Click
-        If y = False Then
+        If pending = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "/" & vbCrLf
             op = 1
-            y = True
-            b = False
-        ElseIf y = True Then
+            pending = True
+            typing = False
+        ElseIf pending = True Then
             num1 = txtEnter.Text
             If op = 5 Then op = lastOp
             Select Case op
@@ -319,21 +320,21 @@ Public Class frmCalcIt
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "/" & vbCrLf
 
             ' reset must be at the end
-            b = False
+            typing = False
             op = 1
-            y = True
+            pending = True
             txtEnter.Text = num2
         End If
     End Sub
 
     Private Sub btAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAdd.Click
-        If y = False Then
+        If pending = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "+" & vbCrLf
             op = 2
-            y = True
-            b = False
-        ElseIf y = True Then
+            pending = True
+            typing = False
+        ElseIf pending = True Then
             num1 = txtEnter.Text
             If op = 5 Then op = lastOp
             Select Case op
@@ -354,22 +355,22 @@ Public Class frmCalcIt
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "+" & vbCrLf
 
             ' reset must be at the end
-            b = False
+            typing = False
             op = 2
-            y = True
+            pending = True
             txtEnter.Text = num2
         End If
 
     End Sub
 
     Private Sub btSub_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSub.Click
-        If y = False Then
+        If pending = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "-" & vbCrLf
             op = 3
-            y = True
-            b = False
-        ElseIf y = True Then
+            pending = True
+            typing = False
+        ElseIf pending = True Then
             num1 = txtEnter.Text
             If op = 5 Then op = lastOp
             Select Case op
@@ -390,22 +391,22 @@ Public Class frmCalcIt
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "-" & vbCrLf
 
             ' reset must be at the end
-            b = False
+            typing = False
             op = 3
-            y = True
+            pending = True
             txtEnter.Text = num2
         End If
 
     End Sub
 
     Private Sub btPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPower.Click
-        If y = False Then
+        If pending = False Then
             num2 = txtEnter.Text
             txtRecord.Text += num2 & vbCrLf & "^" & vbCrLf
             op = 4
-            y = True
-            b = False
-        ElseIf y = True Then
+            pending = True
+            typing = False
+        ElseIf pending = True Then
             num1 = txtEnter.Text
             If op = 5 Then op = lastOp
             Select Case op
@@ -426,23 +427,24 @@ Public Class frmCalcIt
             txtRecord.Text += num1 & "  (" & num2 & ")" & vbCrLf & "^" & vbCrLf
 
             ' reset must be at the end
-            b = False
+            typing = False
             op = 4
-            y = True
+            pending = True
             txtEnter.Text = num2
         End If
 
     End Sub
 
     ''' <summary>
-    ''' Setting op to 5 while lastOp keeps the pending operator lets Equal or the next operator still
-    ''' apply it: 9 + 16 Sqrt = shows 4, then 4 + 9 = 13. A second instant function keeps lastOp.
+    ''' Setting op to 5 while lastOp keeps the pending operator lets Equal or the next operator
+    ''' still apply it: 9 + 16 Sqrt = shows 4, then 4 + 9 = 13. A second instant function keeps
+    ''' lastOp.
     ''' </summary>
     Private Sub btSqrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSqrt.Click
         ' sqrt instantaneous
         txtEnter.Text = Math.Sqrt(Val(txtEnter.Text))
         txtRecord.Text += "Sqrt  (" & txtEnter.Text & ")" & vbCrLf
-        b = False
+        typing = False
         If op <> 5 Then lastOp = op
         op = 5
     End Sub
@@ -461,7 +463,7 @@ Public Class frmCalcIt
         txtRecord.Text += txtEnter.Text & "%  (" & num1 & ")" & vbCrLf
         txtEnter.Text = num1
 
-        b = False
+        typing = False
         If op <> 5 Then lastOp = op
         op = 5
     End Sub
@@ -472,15 +474,15 @@ Public Class frmCalcIt
         num1 = 1 / Val(num1)
         txtRecord.Text += "1/" & txtEnter.Text & "  (" & num1 & ")" & vbCrLf
         txtEnter.Text = num1
-        b = False
+        typing = False
         If op <> 5 Then lastOp = op
         op = 5
     End Sub
 
     Private Sub btEqual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btEqual.Click
         num1 = txtEnter.Text
-        ' When op is 5 the operator saved in lastOp is used. If lastOp is also 5, none was pending and the
-        ' entry becomes the result.
+        ' When op is 5 the operator saved in lastOp is used. If lastOp is also 5, none was pending
+        ' and the entry becomes the result.
         Select Case op
             Case 0
                 num2 = Val(num1) * Val(num2)
@@ -510,11 +512,11 @@ Public Class frmCalcIt
         End Select
         txtRecord.Text += num1 & vbCrLf & "=" & vbCrLf & num2 & vbCrLf & vbCrLf
 
-        b = False
+        typing = False
         ' Because op is kept, pressing = again repeats the last operation on the result: 2 + 3 = =
         ' shows 5, then 10.
         lastOp = 5
-        y = False   ' this enables to work with results
+        pending = False   ' this enables to work with results
         txtEnter.Text = num2
     End Sub
 
@@ -526,8 +528,8 @@ Public Class frmCalcIt
         txtEnter.Text = "0"
         num1 = ""
         num2 = ""
-        y = False
-        b = False
+        pending = False
+        typing = False
         numBack = 1
         op = 2
     End Sub
